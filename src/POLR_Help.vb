@@ -1,0 +1,5 @@
+Partial Public Class polr
+    Inherits System.Windows.Forms.Form
+
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class polr
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button213 As System.Windows.Forms.Button
+    Friend WithEvents Button214 As System.Windows.Forms.Button
+    Friend WithEvents Button215 As System.Windows.Forms.Button
+    Friend WithEvents Button216 As System.Windows.Forms.Button
+    Friend WithEvents Button217 As System.Windows.Forms.Button
+    Friend WithEvents Button218 As System.Windows.Forms.Button
+    Friend WithEvents Button219 As System.Windows.Forms.Button
+    Friend WithEvents Button220 As System.Windows.Forms.Button
+    Friend WithEvents Button221 As System.Windows.Forms.Button
+    Friend WithEvents Button222 As System.Windows.Forms.Button
+    Friend WithEvents Button223 As System.Windows.Forms.Button
+    Friend WithEvents Button224 As System.Windows.Forms.Button
+    Friend WithEvents Button256 As System.Windows.Forms.Button
+    Friend WithEvents difficultyLabel As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxPOLR As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelScore As System.Windows.Forms.Label
+    Friend WithEvents LabelTime As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ButtonPauseGame As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents GameToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PauseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EasyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MediumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HarderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MeltdownToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuEndGame As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BoardSizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MediumToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LargeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HighScoresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents showscores As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutPOLRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowToPlayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ExtraHardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents gameOverLabel As System.Windows.Forms.Label
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents RegisterFullVersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dropcolorlarge0 As System.Windows.Forms.PictureBox
+    Friend WithEvents dropmedium As System.Windows.Forms.PictureBox
+    Friend WithEvents dropsmall As System.Windows.Forms.PictureBox
+    Friend WithEvents blankbox As System.Windows.Forms.PictureBox
+    Friend WithEvents hourglass0 As System.Windows.Forms.PictureBox
+    Friend WithEvents hourglass1 As System.Windows.Forms.PictureBox
+End Class
