@@ -26,7 +26,7 @@ Partial Public Class polr
         Next
     End Sub
 
-    Private Sub Button256_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button256.Click
+    Private Sub Button256_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button256.Click, NewGameToolStripMenuItem.Click
         tutpic4.Visible = False
         tutpic5.Visible = False
         ' Any other value starts a new game.

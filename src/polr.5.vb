@@ -272,9 +272,9 @@ Partial Public Class polr
             sum = sum + mod10   ' computes an addition sequence
             count = count + mod10  ' used for a numeric combination bang pattern
             If count = newcolor Then
-                ' Only in tutorial step 8, modvalue counts groups that closed on the target and
+                ' Only in tutorial step 10, modvalue counts groups that closed on the target and
                 ' huh notes a single cell equal to the target.
-                If tutorial = 8 Then
+                If tutorial = 10 Then
                     If mod10 = newcolor Then huh = 1
                     modvalue = modvalue + 1
                 End If

@@ -261,7 +261,7 @@ Partial Public Class polr
 		Dim looproot As Integer
 		Dim looproot2 As Integer
 		For looproot = 0 To 1000
-			selected(looproot2) = 0
+			selected(looproot) = 0
 		Next
 	End Sub
 	''' <summary>
@@ -463,7 +463,7 @@ Partial Public Class polr
 
     Public Sub celldisable()
 		Dim looproot As Integer
-        For looproot = 0 To 120
+        For looproot = 1 To 120
             cell(looproot - 1).BackColor = Color.White
             cell(looproot - 1).Enabled = False
             cell(239 - (looproot - 1)).BackColor = Color.White
