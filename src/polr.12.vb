@@ -18,7 +18,7 @@ Partial Public Class polr
         refreshgrid()
         Select Case tutorial
             Case 1
-                tutorialRichTextBox.Text = "Welcome to POLR!" & Chr(13) & "The board is a grid of squares. Each square has a value from 1 to the maximum random value, shown as its number and its colour." & Chr(13) & "Press Next to go on."
+                tutorialRichTextBox.Text = "Welcome to POLR!" & vbNewLine & "The board is a grid of squares. Each square has a value from 1 to the maximum random value, shown as its number and its colour." & vbNewLine & "Press Next to go on."
             Case 2
                 tutorialRichTextBox.Text = "The grey row at the top is where the drops come in. Drops fall one row at a time, always towards the lowest value below them."
             Case 3
@@ -36,7 +36,7 @@ Partial Public Class polr
                 nextButton.Enabled = False
                 tutorialRichTextBox.Text = "Now make a match sequence: click 2 squares with the same value, then click the second one again."
             Case 8
-                tutorialRichTextBox.Text = "Next comes the addition sequence: click squares whose values add up to the building number, then click the building square and click it again." & Chr(13) & "For example 2 and 3, then a 5."
+                tutorialRichTextBox.Text = "Next comes the addition sequence: click squares whose values add up to the building number, then click the building square and click it again." & vbNewLine & "For example 2 and 3, then a 5."
             Case 9
                 selectoverride = 0
                 bangoverride = 0
@@ -50,7 +50,7 @@ Partial Public Class polr
                 hinder = 0
                 selectoverride = 0
                 bangoverride = 0
-                tutorialRichTextBox.Text = "A combination sequence joins several groups that each add up to the building number, for example 2 and 3, then 5, then 1 and 4, and last the 5 you are building." & Chr(13) & "Every square of a good sequence becomes an hourglass. The drops are falling now: play on, and press Next when you are done."
+                tutorialRichTextBox.Text = "A combination sequence joins several groups that each add up to the building number, for example 2 and 3, then 5, then 1 and 4, and last the 5 you are building." & vbNewLine & "Every square of a good sequence becomes an hourglass. The drops are falling now: play on, and press Next when you are done."
             Case Else
                 gameend()
                 tutorial = 0

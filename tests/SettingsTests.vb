@@ -41,7 +41,12 @@ Public Class SettingsTests
     <Fact>
     Public Sub BoardSizeIsStoredAndTheBoardRelaid()
         Start()
+        ' before the first game the drops have no speed yet: the timer stays off
+        f.MediumToolStripMenuItem1.PerformClick()
+        Assert.Equal("1", PolLine(3))
+        Assert.False(f.Timer1.Enabled)
         f.Button256.PerformClick()
+        Assert.Equal(37, f.cell(16).Width)
         SetCells(76, 4, 78, 4)
         Click(76)
         f.board(5, 5, 1) = 3
@@ -56,6 +61,7 @@ Public Class SettingsTests
         Assert.Equal(0, f.board(1, 1, 1))
         Assert.Equal(2, f.board(5, 1, 1))
         Assert.True(f.board(5, 5, 1) >= 3)
+        Assert.True(f.Timer1.Enabled)
         f.ExtraLargeToolStripMenuItem.PerformClick()
         Assert.Equal("3", PolLine(3))
         Assert.Equal(52, f.cell(16).Width)
