@@ -259,7 +259,6 @@ Partial Public Class polr
     End Sub
 	Public Sub init_selected()
 		Dim looproot As Integer
-		Dim looproot2 As Integer
 		For looproot = 0 To 1000
 			selected(looproot) = 0
 		Next
