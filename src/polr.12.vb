@@ -18,9 +18,9 @@ Partial Public Class polr
         refreshgrid()
         Select Case tutorial
             Case 1
-                tutorialRichTextBox.Text = "Welcome to POLR!" & vbNewLine & "The board is a grid of squares. Each square has a value from 1 to the maximum random value, shown as its number and its colour." & vbNewLine & "Press Next to go on."
+                tutorialRichTextBox.Text = "Welcome to POLR!" & vbNewLine & "The board is a grid of squares. Each square starts with a value from 1 to the maximum random value, shown as its number and its colour." & vbNewLine & "Press Next to go on."
             Case 2
-                tutorialRichTextBox.Text = "The grey row at the top is where the drops come in. Drops fall one row at a time, always towards the lowest value below them."
+                tutorialRichTextBox.Text = "The drops come in from a hidden row just above the board and first show in the top row. Drops fall one row at a time, always towards the lowest value below them."
             Case 3
                 tutorialRichTextBox.Text = "A falling drop gathers the value of every square it passes. When no square below lets it pass, the drop is caught and its value is added to your score. If a drop reaches the bottom row, the game is over."
             Case 4
@@ -40,7 +40,7 @@ Partial Public Class polr
             Case 9
                 selectoverride = 0
                 bangoverride = 0
-                tutorialRichTextBox.Text = "If the values add up to more or less than the building number, the sequence is not valid and the squares go back as they were. Try a few addition sequences, then press Next."
+                tutorialRichTextBox.Text = "If a group of values goes past the building number, or the values end short of it, the sequence is not valid and the squares go back as they were. Try a few addition sequences, then press Next."
             Case 10
                 selectoverride = 0
                 bangoverride = 0
