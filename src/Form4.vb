@@ -101,15 +101,16 @@ Public Class Form4
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Accepts 5 through 300 inclusive; the mask allows only digits, up to five of them.
-        If Int(MaskedTextBoxRand.Text) > 300 Then
+        ' Accepts 5 through 300 inclusive; the mask allows only digits, up to five of them, and Val
+        ' reads an empty box as 0.
+        If Int(Val(MaskedTextBoxRand.Text)) > 300 Then
             MessageBox.Show("Select a number less than 300 for cell value assignment")
-        ElseIf Int(MaskedTextBoxRand.Text) < 5 Then
+        ElseIf Int(Val(MaskedTextBoxRand.Text)) < 5 Then
             MessageBox.Show("Select a number greater than 4 for cell value assignment")
         Else
             ' The main window gets the new values only when the bound is in range; a rejected
             ' bound leaves both values unchanged there.
-            temprand = Int(MaskedTextBoxRand.Text)
+            temprand = Int(Val(MaskedTextBoxRand.Text))
             polr.customrand = temprand
             polr.customspeed = tempspeed
             writecustom()

@@ -116,7 +116,8 @@ Partial Public Class polr
         caughtmci.Command = "Play"
     End Sub
     Public Sub badcolor()
-
+        badcolormci.Command = "Stop"
+        badcolormci.Command = "Close"
         badcolormci.FileName = My.Computer.FileSystem.CurrentDirectory & "\wav\badcolor.wav"
         badcolormci.Command = "Open"
         badcolormci.Command = "Play"

@@ -49,6 +49,7 @@ Partial Public Class polr
                     lowvalue = board(drowpt + 1, dcolpt - 1, 0)
                 ElseIf direction = 0 Then
                     direction = 2
+                    lowvalue = board(drowpt + 1, dcolpt - 1, 0)
                 ElseIf lowvalue = board(drowpt + 1, dcolpt - 1, 0) Then
                     direction = 4
 
@@ -102,7 +103,6 @@ Partial Public Class polr
             End If
 
             If direction <> 0 Then
-                board(drowpt, dcolpt, 2) = dropnum + 1
                 drops(dropnum, 1) = drowpt : drops(dropnum, 2) = dcolpt
                 ' move the drop here
             End If
@@ -118,8 +118,8 @@ Partial Public Class polr
                 ' cell holding 13 matches drop 3. This must be read before the next lines
                 ' overwrite the value.
                 modhold = board(i, klevel, 0) Mod 10
-                MessageBox.Show("modhold " & modhold)
-                MessageBox.Show("dropnum " & dropnum)
+                Debug.WriteLine("modhold " & modhold)
+                Debug.WriteLine("dropnum " & dropnum)
                 board(i, klevel, 0) = drops(dropnum, 3)
                 If modhold = dropnum Then
                     If soundfx = True Then dink()
@@ -152,7 +152,7 @@ Partial Public Class polr
                                 mult10.Visible = True
                         End Select
                     End If
-                    MessageBox.Show(multiplier)
+                    Debug.WriteLine(multiplier)
 
                     ' For example, multiplier 3 and a drop worth 5 add 15.
                     score = score + (multiplier * drops(dropnum, 3))
@@ -498,7 +498,7 @@ Partial Public Class polr
 
         If win = 1 Then
             source = selected(lastclicks - 1)
-            row = Int(source / boardHeight) : col = source Mod boardWidth
+            row = Int(source / boardWidth) : col = source Mod boardWidth
             newcolor = board(row, col, 0)
             sum = newcolor ' this sets up an addtion sequence 
 
@@ -507,12 +507,12 @@ Partial Public Class polr
         i = 0
         While i < lastclicks - 1 And win
             source = selected(i)
-            row = Int(source / boardHeight) : col = source Mod boardWidth
+            row = Int(source / boardWidth) : col = source Mod boardWidth
             mod10 = board(row, col, 0)
             sum = sum + mod10   ' computes an addition sequence
             count = count + mod10  ' used for a numeric combination bang pattern
             If count = newcolor Then
-                If tutorial = 8 Then
+                If tutorial = 10 Then
                     If mod10 = newcolor Then huh = 1
                     modvalue = modvalue + 1
                 End If
@@ -529,7 +529,7 @@ Partial Public Class polr
         If count > 0 Then win = 0
 
         If win = 0 Then
-            MessageBox.Show(count)
+            Debug.WriteLine(count)
         End If
         If win = 1 Then
             ' activity burst for scoring a successful bang
@@ -541,7 +541,7 @@ Partial Public Class polr
 
                 source = selected(i)
                 testbox = cell(source)
-                row = Int(source / boardHeight) : col = source Mod boardWidth
+                row = Int(source / boardWidth) : col = source Mod boardWidth
                 i = i + 1
 
 
@@ -613,7 +613,7 @@ Partial Public Class polr
             While i < lastclicks
 
                 source = selected(i)
-                row = Int(source / boardHeight) : col = source Mod boardWidth
+                row = Int(source / boardWidth) : col = source Mod boardWidth
                 board(row, col, 1) = 0
 
                 i = i + 1

@@ -68,11 +68,11 @@ Partial Public Class polr
         End If
         If valid <> 0 Then
             'this block of code assigns buildnum with whatever is being built.  It us used later in the bang for scoring
-            MessageBox.Show("valid")
+            Debug.WriteLine("valid")
             ' buildnum is the value of the last clicked cell, found by turning its flat index into
             ' a row and a column.
             pos = selected(oldclicks - 1)
-            looproot = Int(pos / boardHeight)
+            looproot = Int(pos / boardWidth)
             looproot2 = pos Mod boardWidth
             buildnum = board(looproot, looproot2, 0)
             tempval = buildnum
@@ -88,7 +88,7 @@ Partial Public Class polr
 
             boardstart = selected(looproot3)
 
-            looproot = Int(boardstart / boardHeight)
+            looproot = Int(boardstart / boardWidth)
             looproot2 = boardstart Mod boardWidth 'this is the actual type of where the cursor is in the array
             tempnum = board(looproot, looproot2, 0) ' this is the number of the cell in the array
             tempval += tempnum 'adds the number of the selected board to the running total
@@ -97,10 +97,10 @@ Partial Public Class polr
             ' can be chained in one sequence, e.g. 6, 2, 4 and then the 6 being built.
             If summer = buildnum Then 'if its time to explode a set...
 
-                ' In tutorial step 8, temploop counts completed sets. addition2 records that a set
+                ' In tutorial step 10, temploop counts completed sets. addition2 records that a set
                 ' was closed by a single cell equal to buildnum, which makes it a match rather
                 ' than an addition.
-                If tutorial = 8 Then
+                If tutorial = 10 Then
                     If tempnum = buildnum Then
                         addition2 = 1
                     End If
@@ -131,7 +131,7 @@ Partial Public Class polr
             Do While looproot3 < oldclicks
                 boardstart = selected(looproot3)
 
-                looproot = Int(boardstart / boardHeight)
+                looproot = Int(boardstart / boardWidth)
                 looproot2 = boardstart Mod boardWidth
                 looproot3 += 1
                 ' State 3 marks the cell as an hourglass. Its value is redrawn at once in the
@@ -247,7 +247,7 @@ Partial Public Class polr
 
             Do While looproot3 < oldclicks
                 boardstart = selected(looproot3)
-                looproot = Int(boardstart / boardHeight)
+                looproot = Int(boardstart / boardWidth)
                 looproot2 = boardstart Mod boardWidth
                 board(looproot, looproot2, 1) = 0
                 looproot3 += 1
@@ -652,24 +652,28 @@ Partial Public Class polr
 
         highsave = ""
 
-        Do While looproot < 60
-            scorenames(looproot) = inreader.ReadLine()
-            tempstr2 = inreader.ReadLine()
-            ' The hashed text is every name and score joined in file order, so editing or
-            ' reordering any line changes the hash.
-            highsave += scorenames(looproot) + tempstr2
+        ' The file is closed even when a score line fails to convert.
+        Try
+            Do While looproot < 60
+                scorenames(looproot) = inreader.ReadLine()
+                tempstr2 = inreader.ReadLine()
+                ' The hashed text is every name and score joined in file order, so editing or
+                ' reordering any line changes the hash.
+                highsave += scorenames(looproot) + tempstr2
 
 
-            scores(looproot) = Convert.ToInt32(tempstr2)
+                scores(looproot) = Convert.ToInt32(tempstr2)
 
-            looproot += 1
-        Loop
+                looproot += 1
+            Loop
 
-        scorenames(60) = inreader.ReadLine()
+            scorenames(60) = inreader.ReadLine()
 
-        inreader.Close()
+        Finally
+            inreader.Close()
 
-        tempstream.Close()
+            tempstream.Close()
+        End Try
 
 
         'next lets read in the salt that will build the hashstring with which we will compare the actual hash

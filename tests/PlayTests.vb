@@ -122,6 +122,61 @@ Public Class PlayTests
     End Sub
 
     <Fact>
+    Public Sub DripcolorMovesADropToTheLowestCellBelowAndLandsItQuietly()
+        NewGame()
+        OnlyDrop(3, 7, 4)
+        SetCells(66, 5, 67, 2, 68, 6)
+        f.dripcolor(0)
+        Assert.Equal({4, 7, 6}, {f.drops(0, 1), f.drops(0, 2), f.drops(0, 3)})
+        Assert.Equal(1, f.board(4, 7, 2))
+        ' straight down is blocked: the lower of the two diagonals wins
+        f.board(5, 7, 1) = 3
+        SetCells(81, 2, 83, 5)
+        f.dripcolor(0)
+        Assert.Equal({5, 6, 8}, {f.drops(0, 1), f.drops(0, 2), f.drops(0, 3)})
+        For c As Integer = 5 To 7
+            f.board(6, c, 1) = 3
+        Next
+        f.dripcolor(0)
+        Assert.Equal(8, f.board(5, 6, 0))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub Bang2AndBang3FindLowerRowsAndPassTutorialStepTen()
+        NewGame()
+        ' these two play their sounds from wav files, which are not here
+        f.soundfx = False
+        f.tutorial = 10
+        ' the row above holds other values, so a row read with the wrong divisor fails
+        SetCells(61, 1, 62, 1, 63, 1, 76, 2, 77, 3, 78, 5)
+        Click(76, 77, 78)
+        f.selected(3) = 78
+        f.bang2()
+        Assert.Equal(10, f.score)
+        Assert.True(f.board(5, 1, 1) >= 3)
+        Assert.True(f.nextButton.Enabled)
+        Assert.StartsWith("Great!  That was a good addition sequence", f.tutorialRichTextBox.Text)
+        f.nextButton.Enabled = False
+        SetCells(76, 1, 77, 1, 78, 1, 91, 2, 92, 3, 93, 5)
+        Click(91, 92, 93)
+        f.selected(3) = 93
+        f.bang3()
+        Assert.Equal(20, f.score)
+        Assert.True(f.board(6, 3, 1) >= 3)
+        Assert.True(f.nextButton.Enabled)
+        ' a failed bang3 puts its cells back with no dialog of its own
+        f.tutorial = 0
+        SetCells(106, 4, 108, 5)
+        Click(106, 108)
+        f.selected(2) = 108
+        f.bang3()
+        Assert.Equal(20, f.score)
+        Assert.Equal(0, f.board(7, 1, 1))
+        Assert.Equal({"Great Job.  you built 5's.", "Great Job.  you built 5's."}, Messages)
+    End Sub
+
+    <Fact>
     Public Sub PauseHoldsTheDropsAndResumes()
         NewGame()
         OnlyDrop(0, 7, 0)

@@ -28,6 +28,11 @@ Public Class SettingsTests
         custom.Button1.PerformClick()
         Assert.Equal("Select a number greater than 4 for cell value assignment", Messages.Single())
         Assert.Equal("0", PolLine(6))
+        ' an empty box is refused the same way
+        custom.MaskedTextBoxRand.Text = ""
+        custom.Button1.PerformClick()
+        Assert.Equal(2, Messages.Count)
+        Assert.Equal(Messages(0), Messages(1))
         custom.MaskedTextBoxRand.Text = "20"
         custom.Button1.PerformClick()
         Assert.Equal({"3", "20"}, File.ReadAllLines("pol.dat").Skip(5))
