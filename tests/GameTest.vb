@@ -68,7 +68,7 @@ Public MustInherit Class GameTest
     End Sub
 
     ''' <summary>
-    ''' Leaves drop 0 alone on the board at (row, col) holding value.
+    ''' Leaves drop 0 alone on the board at (row, col) holding value, not yet marked as upward.
     ''' </summary>
     Protected Sub OnlyDrop(ByVal row As Integer, ByVal col As Integer, ByVal value As Integer)
         For r As Integer = 0 To 15
@@ -80,6 +80,7 @@ Public MustInherit Class GameTest
         f.drops(0, 1) = row
         f.drops(0, 2) = col
         f.drops(0, 3) = value
+        f.drops(0, 4) = 0
     End Sub
 
     Private Sub answer(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
