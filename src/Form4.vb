@@ -121,8 +121,6 @@ Public Class Form4
     Sub writecustom()
         Dim anims As String
         Dim skill As String
-        Dim speed As String
-        Dim rand As String
         Dim music As String
         Dim soundd As String
         Dim pic As String
@@ -136,10 +134,6 @@ Public Class Form4
             soundd = sr.ReadLine
             music = sr.ReadLine
             pic = sr.ReadLine
-            ' Speed and bound are always the sixth and seventh lines; whatever those lines held
-            ' before is replaced.
-            speed = tempspeed
-            rand = temprand
             ' The reader must be closed and the five kept lines read before the file is reopened
             ' with FileMode.Create, which empties it.
             sr.Close()
@@ -154,8 +148,10 @@ Public Class Form4
             sw.WriteLine(soundd)
             sw.WriteLine(music)
             sw.WriteLine(pic)
-            sw.WriteLine(speed)
-            sw.WriteLine(rand)
+            ' Speed and bound are always the sixth and seventh lines; whatever those lines held
+            ' before is replaced.
+            sw.WriteLine(tempspeed)
+            sw.WriteLine(temprand)
             sw.Close()
         End If
     End Sub

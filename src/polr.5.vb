@@ -13,8 +13,7 @@ Partial Public Class polr
         ' determines which direction a drip will fall
 
         Dim newrow As Integer
-        Dim newpoint As Integer
-        Dim i, drowpt, dcolpt, klevel As Integer
+        Dim drowpt, dcolpt As Integer
         Dim direction As Integer = 0
         Dim lowvalue As Integer = 0
         newrow = drops(dropnum, 1) + 1   ' begin by checking below
@@ -109,18 +108,16 @@ Partial Public Class polr
 
             ' No passable cell lies below, so the drop lands where it is.
             If direction = 0 Then
-                i = drowpt : klevel = dcolpt ' if drop does not move, drowpt and dcolpt are unchanged.
-
                 Dim newcell As Integer
                 Dim modhold As Integer = 0
-                newcell = i * 15 + klevel
+                newcell = drowpt * 15 + dcolpt
                 ' The last digit of the cell's old value is compared with the drop's index, so a
                 ' cell holding 13 matches drop 3. This must be read before the next lines
                 ' overwrite the value.
-                modhold = board(i, klevel, 0) Mod 10
+                modhold = board(drowpt, dcolpt, 0) Mod 10
                 Debug.WriteLine("modhold " & modhold)
                 Debug.WriteLine("dropnum " & dropnum)
-                board(i, klevel, 0) = drops(dropnum, 3)
+                board(drowpt, dcolpt, 0) = drops(dropnum, 3)
                 If modhold = dropnum Then
                     If soundfx = True Then dink()
 
@@ -156,13 +153,13 @@ Partial Public Class polr
 
                     ' For example, multiplier 3 and a drop worth 5 add 15.
                     score = score + (multiplier * drops(dropnum, 3))
-                    board(i, klevel, 3) = 1 ' used for keeping a count
+                    board(drowpt, dcolpt, 3) = 1 ' used for keeping a count
                     cell(newcell).Image = largedropgone.Image
 
                 ElseIf modhold <> dropnum Then
                     score = score - drops(dropnum, 3)
                     ' A miss also wipes the multiplier and all of its indicators.
-                    board(i, klevel, 3) = 100 ' used for keeping a count
+                    board(drowpt, dcolpt, 3) = 100 ' used for keeping a count
                     mult1.Visible = False
                     mult2.Visible = False
                     mult3.Visible = False
@@ -180,7 +177,7 @@ Partial Public Class polr
                         cell(newcell).Image = gonebad.Image
                     End If
                 End If
-                board(i, klevel, 1) = 0
+                board(drowpt, dcolpt, 1) = 0
                 place(dropnum)
                 ' drops(n, 0) = 1 marks the drop as finished, both on landing and on merging.
                 drops(dropnum, 0) = 1

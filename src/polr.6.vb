@@ -11,9 +11,6 @@ Partial Public Class polr
         Dim looproot3 As Integer
 		Dim looproot As Integer
 		Dim pos As Integer
-		Dim size As Integer
-		Dim temp As Integer
-        Dim status As Integer
 		Dim summer As Integer
 		Dim valid As Integer = 1
 		Dim temploop As Integer
@@ -602,10 +599,8 @@ Partial Public Class polr
 	''' would change the table.
 	''' </summary>
 	Public Function ishighscore() As Boolean
-		Dim root As Boolean
 		Dim looproot As Integer
 		Dim tempscore As Integer
-		root = True
 		tempscore = score
 		Dim writeroot As Integer
 		For looproot = 0 To 4
@@ -627,11 +622,9 @@ Partial Public Class polr
 	Public Function readhighscores() As Boolean
 
 
-        Dim tempstr As String
         Dim tempstr2 As String
 
         Dim looproot As Integer         'temp variable for reading files
-        Dim looproot2 As Integer
 
 		'read high scores from the encrypted file
         looproot = 0
@@ -743,8 +736,6 @@ Partial Public Class polr
 
         BackColor = Color.Black
         PictureBoxPOLR.BackColor = Color.White
-		Dim testPath As Object
-		testPath = My.Computer.FileSystem.CurrentDirectory
 		ProgressBar1.Visible = True
 		' ResizeBoard replaces this value with the one chosen in the size menu.
 		cellsize = 2

@@ -108,7 +108,6 @@ Partial Public Class polr
                 For r As Integer = boardHeight - 1 To 0 Step -1
                     For c As Integer = 0 To boardWidth - 1
                         Dim dripPoints As Integer = board(r, c, 2)
-                        Dim dripVal As Integer = board(r, c, 0)
                         If dripPoints > 0 Then
                             dropn = board(r, c, 2) - 1
                             drip(dropn)
