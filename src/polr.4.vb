@@ -22,12 +22,10 @@ Partial Public Class polr
 
 
     Private Sub LoadCustomCursors()
-        Dim AsmName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name.ToString()
+        Dim AsmName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name
         Dim ism As System.IO.Stream
         Dim i As Integer
-        ' Loads exactly 11 cursors, so cursorFileName and customCursors must both have at least
-        ' indices 0 to 10.
-        For i = 0 To 10
+        For i = 0 To NUM_OF_CURSORS - 1
             ' Resource names are the assembly name, a dot, then the file name. A mismatch leaves
             ' no stream to build the cursor from.
             ism = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(AsmName + "." + cursorFileName(i))
@@ -394,7 +392,7 @@ Partial Public Class polr
         ElseIf board(y, newx, 2) > 0 Then
             ' The target holds another drop (its index + 1). This drop's count is added to that
             ' drop.
-            drops(board(y, newx, 2) - 1, 3) = Int(drops(board(y, newx, 2) - 1, 3) + drops(dropnum, 3))
+            drops(board(y, newx, 2) - 1, 3) = drops(board(y, newx, 2) - 1, 3) + drops(dropnum, 3)
             board(y, newx, 1) = 0
             place(dropnum)
             drops(dropnum, 0) = 1
@@ -403,7 +401,7 @@ Partial Public Class polr
             ' entering a cell worth 2 gives 5.
             drops(dropnum, 1) = y
             drops(dropnum, 2) = newx
-            drops(dropnum, 3) = Int(drops(dropnum, 3)) + Int(board(y, newx, 0))
+            drops(dropnum, 3) = drops(dropnum, 3) + board(y, newx, 0)
             board(y, newx, 2) = dropnum + 1
             ' Falling onto a selected cell triggers it.
             If board(y, newx, 1) = 2 Then

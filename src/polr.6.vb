@@ -441,7 +441,7 @@ Partial Public Class polr
 
         pause = 0
 		acount = 0
-        gametime = CStr(0)
+        gametime = "0"
 		' Only columns 0 to 3 of drops are cleared here. initDrops clears column 4.
 		For looproot2 As Integer = 0 To 99
 			drops(looproot2, 0) = 0
@@ -911,14 +911,14 @@ Partial Public Class polr
             For looproot2 = 0 To boardWidth - 1
                 ' Cells are laid out row by row, so the cell index is row * boardWidth + column.
                 ' With a width of 15, row 2, column 3 is cell 33.
-                compactboardnum = CInt(Int(looproot * boardWidth + looproot2))
+                compactboardnum = looproot * boardWidth + looproot2
                 tempcell = cell(compactboardnum)
                 tempcell.Width = cellsizeconst
                 tempcell.Height = cellsizeconst
-                tempcell.Left = CInt(playboxleft + looproot2 * cellsizeconst)
+                tempcell.Left = playboxleft + looproot2 * cellsizeconst
                 ' Row 0, the drop entry row, sits one cell height above playboxtop + 10, and each
                 ' later row is one cell lower.
-                tempcell.Top = CInt(10 + playboxtop - cellsizeconst + looproot * cellsizeconst)
+                tempcell.Top = 10 + playboxtop - cellsizeconst + looproot * cellsizeconst
                 ' Longer numbers get smaller fonts. More than three characters gets the smallest
                 ' of the three fonts for that cell size, exactly three gets the middle one, and
                 ' shorter text gets the largest.

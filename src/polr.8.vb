@@ -609,14 +609,9 @@ Partial Public Class polr
                                             m1.Image = (dropanixl8.Image)
                                         Case (9 * T) To (10 * T - 1)
                                             m1.Image = (dropanixl9.Image)
-                                        ' This case and the next take their bounds from
-                                        ' NUM_OF_CURSORS, so changing the cursor count also moves
-                                        ' where picture 10 ends and picture 9 begins. With T = 1
-                                        ' and NUM_OF_CURSORS = 11, each range is exactly one frame
-                                        ' wide.
-                                        Case (10 * T) To (NUM_OF_CURSORS * T - 1)
+                                        Case (10 * T) To (11 * T - 1)
                                             m1.Image = (dropanixl10.Image)
-                                        Case (NUM_OF_CURSORS * T) To (12 * T - 1)
+                                        Case (11 * T) To (12 * T - 1)
                                             m1.Image = (dropanixl9.Image)
                                         Case (12 * T) To (13 * T - 1)
                                             m1.Image = (dropanixl8.Image)
@@ -660,9 +655,9 @@ Partial Public Class polr
                                             m1.Image = (dropani8.Image)
                                         Case (9 * T) To (10 * T - 1)
                                             m1.Image = (dropani9.Image)
-                                        Case (10 * T) To (NUM_OF_CURSORS * T - 1)
+                                        Case (10 * T) To (11 * T - 1)
                                             m1.Image = (dropani10.Image)
-                                        Case (NUM_OF_CURSORS * T) To (12 * T - 1)
+                                        Case (11 * T) To (12 * T - 1)
                                             m1.Image = (dropani9.Image)
                                         Case (12 * T) To (13 * T - 1)
                                             m1.Image = (dropani8.Image)
@@ -706,9 +701,9 @@ Partial Public Class polr
                                             m1.Image = (dropanim8.Image)
                                         Case (9 * T) To (10 * T - 1)
                                             m1.Image = (dropanim9.Image)
-                                        Case (10 * T) To (NUM_OF_CURSORS * T - 1)
+                                        Case (10 * T) To (11 * T - 1)
                                             m1.Image = (dropanim10.Image)
-                                        Case (NUM_OF_CURSORS * T) To (12 * T - 1)
+                                        Case (11 * T) To (12 * T - 1)
                                             m1.Image = (dropanim9.Image)
                                         Case (12 * T) To (13 * T - 1)
                                             m1.Image = (dropanim8.Image)
@@ -753,9 +748,9 @@ Partial Public Class polr
                                         Case (9 * T) To (10 * T - 1)
                                             m1.Image = (dropanis9.Image)
 
-                                        Case (10 * T) To (NUM_OF_CURSORS * T - 1)
+                                        Case (10 * T) To (11 * T - 1)
                                         m1.Image = (dropanis10.Image)
-                                        Case (NUM_OF_CURSORS * T) To (12 * T - 1)
+                                        Case (11 * T) To (12 * T - 1)
 
                                         m1.Image = (dropanis9.Image)
                                         Case (12 * T) To (13 * T - 1)
