@@ -208,7 +208,7 @@ Partial Public Class polr
     ''' clears and rescores the cells, then adjusts speed, tile range and tutorial text.
     ''' </summary>
     Sub bang()
-        Dim source, row, col, i, newcolor, mod10, count, clicksdefault As Integer
+        Dim source, row, col, i, newcolor, cellvalue, count, clicksdefault As Integer
         Dim testbox As Button
         Dim correct As Integer = 0
         ' curclicks is cleared before the override check, so an overridden bang still discards the
@@ -217,19 +217,19 @@ Partial Public Class polr
         curclicks = 0
         Dim sum As Integer = 0
         Dim win As Integer = 1
-        Dim huh As Integer = 0
-        Dim huh2 As Integer = 0 'used in here to check if the wrong sequence attempt has already been noted
-        Dim modvalue As Integer = 0 'used in here to check to see if the value of the first cell is 1, thus being a combination sequence attempt
+        Dim matchfound As Integer = 0
+        Dim skipnoted As Integer = 0 'used in here to check if the wrong sequence attempt has already been noted
+        Dim groupcount As Integer = 0 'used in here to count the groups that closed on the target
 
         If bangoverride <> 0 Then
             Exit Sub
         End If
 
-        ' Too many clicks were made in the match step; huh2 keeps the "different values" text from
-        ' replacing this message.
+        ' Too many clicks were made in the match step; skipnoted keeps the "different values" text
+        ' from replacing this message.
         If tutorial = 7 And lastclicks > 2 Then
             win = 1
-            huh2 = 1
+            skipnoted = 1
             tutorialRichTextBox.Text = "That was a valid sequence, but you are skipping ahead." & Chr(13) & "You selected too many cells for one match sequence." & Chr(13) & "  We will get to that but first select 2 squares with the same value and end the sequence."
         End If
         ' In tutorial step 4 every attempt fails.
@@ -265,15 +265,15 @@ Partial Public Class polr
         While i < lastclicks - 1 And win
             source = selected(i)
             row = Int(source / boardWidth) : col = source Mod boardWidth
-            mod10 = board(row, col, 0)
-            sum = sum + mod10   ' computes an addition sequence
-            count = count + mod10  ' used for a numeric combination bang pattern
+            cellvalue = board(row, col, 0)
+            sum = sum + cellvalue   ' computes an addition sequence
+            count = count + cellvalue  ' used for a numeric combination bang pattern
             If count = newcolor Then
-                ' Only in tutorial step 10, modvalue counts groups that closed on the target and
-                ' huh notes a single cell equal to the target.
+                ' Only in tutorial step 10, groupcount counts groups that closed on the target and
+                ' matchfound notes a single cell equal to the target.
                 If tutorial = 10 Then
-                    If mod10 = newcolor Then huh = 1
-                    modvalue = modvalue + 1
+                    If cellvalue = newcolor Then matchfound = 1
+                    groupcount = groupcount + 1
                 End If
                 count = 0
             End If
@@ -412,7 +412,7 @@ Partial Public Class polr
 
         'FORMATTING TUTORIAL DIALOGUE
 
-        If tutorial = 7 And win = 0 AndAlso huh2 = 0 Then
+        If tutorial = 7 And win = 0 AndAlso skipnoted = 0 Then
             tutorialRichTextBox.Text = "Those squares have different values. Please try again."
         End If
 
@@ -430,9 +430,9 @@ Partial Public Class polr
         End If
 
         If tutorial = 10 And win = 1 Then
-            If huh = 1 And modvalue = 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however it was a match sequence, not an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again."
-            If huh = 1 And modvalue > 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however you are skipping a bit ahead. We will talk about combination sequences shortly but for now, let's just make an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again.."
-            If huh = 0 And modvalue = 1 Then
+            If matchfound = 1 And groupcount = 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however it was a match sequence, not an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again."
+            If matchfound = 1 And groupcount > 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however you are skipping a bit ahead. We will talk about combination sequences shortly but for now, let's just make an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again.."
+            If matchfound = 0 And groupcount = 1 Then
                 tutorialRichTextBox.Text = "Great!  That was a good addition sequence. " & Chr(13) & "You are building " & newcolor & "'s. " & Chr(13) & "Note how an hourglass appears in those cells taht you clicked? As before, after around 10 seconds, those hour glasses will become empty and the squares will be assigned a new random number whose value is in the range 1 to the maximum assignable number which is 7 in this case. " & Chr(13) & "Also, you score has increased by the sum of the values of the squares in the hourglass state. " & Chr(13) & "In this case, that sum is " & 2 * newcolor & ". " & Chr(13) & "Try again and press next when you are ready."
                 nextButton.Enabled = True
             End If
@@ -466,22 +466,22 @@ Partial Public Class polr
     ''' changes.
     ''' </summary>
     Sub bang3()
-        Dim source, row, col, i, newcolor, mod10, count As Integer
+        Dim source, row, col, i, newcolor, cellvalue, count As Integer
         Dim testbox As Button
         Dim lastclicks As Integer = curclicks
         curclicks = 0
         Dim sum As Integer = 0
         Dim win As Integer = 1
-        Dim huh As Integer = 0
-        Dim huh2 As Integer = 0
-        Dim modvalue As Integer = 0
+        Dim matchfound As Integer = 0
+        Dim skipnoted As Integer = 0
+        Dim groupcount As Integer = 0
 
         If bangoverride <> 0 Then
             Exit Sub
         End If
         If tutorial = 7 And lastclicks > 2 Then
             win = 1
-            huh2 = 1
+            skipnoted = 1
             tutorialRichTextBox.Text = "That was a valid sequence, but you are skipping ahead." & Chr(13) & "You selected too many cells for one match sequence." & Chr(13) & "  We will get to that but first select 2 squares with the same value and end the sequence."
         End If
         If tutorial = 4 Then win = 0
@@ -505,13 +505,13 @@ Partial Public Class polr
         While i < lastclicks - 1 And win
             source = selected(i)
             row = Int(source / boardWidth) : col = source Mod boardWidth
-            mod10 = board(row, col, 0)
-            sum = sum + mod10   ' computes an addition sequence
-            count = count + mod10  ' used for a numeric combination bang pattern
+            cellvalue = board(row, col, 0)
+            sum = sum + cellvalue   ' computes an addition sequence
+            count = count + cellvalue  ' used for a numeric combination bang pattern
             If count = newcolor Then
                 If tutorial = 10 Then
-                    If mod10 = newcolor Then huh = 1
-                    modvalue = modvalue + 1
+                    If cellvalue = newcolor Then matchfound = 1
+                    groupcount = groupcount + 1
                 End If
                 count = 0
             End If
@@ -580,7 +580,7 @@ Partial Public Class polr
             sum = 0
             clicks = clicks + lastclicks
         End If
-        If tutorial = 7 And win = 0 AndAlso huh2 = 0 Then
+        If tutorial = 7 And win = 0 AndAlso skipnoted = 0 Then
             tutorialRichTextBox.Text = "Those squares have different values. Please try again."
         End If
         If tutorial = 7 And win = 1 And lastclicks <= 2 Then
@@ -595,9 +595,9 @@ Partial Public Class polr
         End If
 
         If tutorial = 10 And win = 1 Then
-            If huh = 1 And modvalue = 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however it was a match sequence, not an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again."
-            If huh = 1 And modvalue > 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however you are skipping a bit ahead. We will talk about combination sequences shortly but for now, let's just make an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again.."
-            If huh = 0 And modvalue = 1 Then
+            If matchfound = 1 And groupcount = 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however it was a match sequence, not an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again."
+            If matchfound = 1 And groupcount > 1 Then tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however you are skipping a bit ahead. We will talk about combination sequences shortly but for now, let's just make an addition sequence. " & Chr(13) & "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " & Chr(13) & "Please try again.."
+            If matchfound = 0 And groupcount = 1 Then
                 tutorialRichTextBox.Text = "Great!  That was a good addition sequence. " & Chr(13) & "You are building " & newcolor & "'s. " & Chr(13) & "Note how an hourglass appears in those cells taht you clicked? As before, after around 10 seconds, those hour glasses will become empty and the squares will be assigned a new random number whose value is in the range 1 to the maximum assignable number which is 7 in this case. " & Chr(13) & "Also, you score has increased by the sum of the values of the squares in the hourglass state. " & Chr(13) & "In this case, that sum is " & 2 * newcolor & ". " & Chr(13) & "Try again and press next when you are ready."
                 nextButton.Enabled = True
             End If

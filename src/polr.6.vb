@@ -7,43 +7,43 @@ Partial Public Class polr
     Inherits System.Windows.Forms.Form
 
 	Public Sub bang2()
-        Dim looproot2 As Integer
-        Dim looproot3 As Integer
-		Dim looproot As Integer
+        Dim col As Integer
+        Dim i As Integer
+		Dim row As Integer
 		Dim pos As Integer
-		Dim summer As Integer
+		Dim count As Integer
 		Dim valid As Integer = 1
-		Dim temploop As Integer
-		Dim tempval As Integer
-		Dim addition As Integer
-        Dim addition2 As Integer
+		Dim groupcount As Integer
+		Dim sum As Integer
+		Dim skipnoted As Integer
+        Dim matchfound As Integer
 
-        temploop = 0
-        Dim oldclicks As Integer
+        groupcount = 0
+        Dim lastclicks As Integer
         ' curclicks is cleared before any early exit, so every call ends the current selection,
         ' even when bangoverride blocks scoring or nothing was clicked.
-        oldclicks = curclicks
+        lastclicks = curclicks
         curclicks = 0
 
-        Dim tempnum As Integer
+        Dim cellvalue As Integer
         Dim buildnum As Integer
 
-        addition = 0
+        skipnoted = 0
 
-        tempval = 0
-        summer = 0
+        sum = 0
+        count = 0
 
-        addition2 = 0
+        matchfound = 0
 
         If bangoverride <> 0 Then
             Exit Sub
         End If
 
-        ' In step 7 a longer valid sequence still scores. addition = 1 only keeps the "different
+        ' In step 7 a longer valid sequence still scores. skipnoted = 1 only keeps the "different
         ' values" message below from being shown.
-        If tutorial = 7 And oldclicks > 2 Then
+        If tutorial = 7 And lastclicks > 2 Then
             valid = 1
-            addition = 1
+            skipnoted = 1
             tutorialRichTextBox.Text = "That was a valid sequence, but you are skipping ahead." + Chr(13) + "You selected too many cells for one match sequence." + Chr(13) + "  We will get to that but first select 2 squares with the same value and end the sequence."
         End If
 
@@ -52,15 +52,15 @@ Partial Public Class polr
             valid = 0
         End If
 
-        If oldclicks = 0 Then
+        If lastclicks = 0 Then
             Exit Sub
         End If
         'First we determine if the sequence is valid.  
         'Rules: first number of the set must be the same as last number
-        If oldclicks < 2 Then
+        If lastclicks < 2 Then
             valid = 0
         End If
-        If selected(oldclicks - 1) <> selected(oldclicks) Then
+        If selected(lastclicks - 1) <> selected(lastclicks) Then
             valid = 0
         End If
         If valid <> 0 Then
@@ -68,75 +68,75 @@ Partial Public Class polr
             Debug.WriteLine("valid")
             ' buildnum is the value of the last clicked cell, found by turning its flat index into
             ' a row and a column.
-            pos = selected(oldclicks - 1)
-            looproot = Int(pos / boardWidth)
-            looproot2 = pos Mod boardWidth
-            buildnum = board(looproot, looproot2, 0)
-            tempval = buildnum
+            pos = selected(lastclicks - 1)
+            row = Int(pos / boardWidth)
+            col = pos Mod boardWidth
+            buildnum = board(row, col, 0)
+            sum = buildnum
         End If
 
-        looproot3 = 0
-        Dim boardstart As Integer
-        boardstart = 0
+        i = 0
+        Dim source As Integer
+        source = 0
 
         'end of determining sequence validity.
         'the function explosion below is where the action is.  
-        Do While looproot3 < oldclicks - 1 And valid
+        Do While i < lastclicks - 1 And valid
 
-            boardstart = selected(looproot3)
+            source = selected(i)
 
-            looproot = Int(boardstart / boardWidth)
-            looproot2 = boardstart Mod boardWidth 'this is the actual type of where the cursor is in the array
-            tempnum = board(looproot, looproot2, 0) ' this is the number of the cell in the array
-            tempval += tempnum 'adds the number of the selected board to the running total
-            summer += tempnum 'adds the numbner to a variable used in knowning when it is time to explode
-            ' summer resets each time a set completes exactly, so a match and several additions
+            row = Int(source / boardWidth)
+            col = source Mod boardWidth 'this is the actual type of where the cursor is in the array
+            cellvalue = board(row, col, 0) ' this is the number of the cell in the array
+            sum += cellvalue 'adds the number of the selected board to the running total
+            count += cellvalue 'adds the numbner to a variable used in knowning when it is time to explode
+            ' count resets each time a set completes exactly, so a match and several additions
             ' can be chained in one sequence, e.g. 6, 2, 4 and then the 6 being built.
-            If summer = buildnum Then 'if its time to explode a set...
+            If count = buildnum Then 'if its time to explode a set...
 
-                ' In tutorial step 10, temploop counts completed sets. addition2 records that a set
+                ' In tutorial step 10, groupcount counts completed sets. matchfound records that a set
                 ' was closed by a single cell equal to buildnum, which makes it a match rather
                 ' than an addition.
                 If tutorial = 10 Then
-                    If tempnum = buildnum Then
-                        addition2 = 1
+                    If cellvalue = buildnum Then
+                        matchfound = 1
                     End If
 
-                    temploop += 1
+                    groupcount += 1
                 End If
 
-                summer = 0
+                count = 0
             End If
             'if the running total previously calculated is bigger than the buildnum or if that square has
             'already been selected on this run, then dont expolde the squares.
-            If summer > buildnum Or board(looproot, looproot2, 2) > 0 Then
+            If count > buildnum Or board(row, col, 2) > 0 Then
                 valid = 0
             End If
 
-            looproot3 += 1
+            i += 1
         Loop
         'if the power is still building at the end of the sequence, then you did not build up to it.
-        If summer > 0 Then
+        If count > 0 Then
             valid = 0
         End If
         If valid <> 0 Then
-            looproot3 = 0
+            i = 0
             If soundfx Then
                 My.Computer.Audio.Play(My.Computer.FileSystem.CurrentDirectory & "\wav\hourglass.wav")
             End If
             Dim hitcell As Button
-            Do While looproot3 < oldclicks
-                boardstart = selected(looproot3)
+            Do While i < lastclicks
+                source = selected(i)
 
-                looproot = Int(boardstart / boardWidth)
-                looproot2 = boardstart Mod boardWidth
-                looproot3 += 1
+                row = Int(source / boardWidth)
+                col = source Mod boardWidth
+                i += 1
                 ' State 3 marks the cell as an hourglass. Its value is redrawn at once in the
-                ' range 1 to maxnum, so scoring must rely on tempval gathered above, not on the
+                ' range 1 to maxnum, so scoring must rely on sum gathered above, not on the
                 ' board.
-                board(looproot, looproot2, 1) = 3
-                board(looproot, looproot2, 0) = Int(Rnd() * maxnum) + 1
-                hitcell = cell(boardstart)
+                board(row, col, 1) = 3
+                board(row, col, 0) = Int(Rnd() * maxnum) + 1
+                hitcell = cell(source)
                 hitcell.Text = ""
                 hitcell.Image = hourglass0.Image
             Loop
@@ -166,31 +166,31 @@ Partial Public Class polr
             End Select
         End If
 
-        ' tempval counts the building cell once plus every cell in the sets, so a plain match of
+        ' sum counts the building cell once plus every cell in the sets, so a plain match of
         ' two 6s scores 12. In color mode it is scaled by multiplier, and a multiplier of 0 counts
         ' as 1.
         If valid <> 0 Then
             If polcolor = 0 Then
-                score += tempval
+                score += sum
             Else
                 If multiplier = 0 Then
-                    score += tempval
+                    score += sum
                 Else
-                    score += multiplier * tempval
+                    score += multiplier * sum
                 End If
             End If
 
-            tempval = 0
+            sum = 0
 
-            clicks += oldclicks
+            clicks += lastclicks
         End If
 
-        If tutorial = 7 And valid = 0 AndAlso addition = 0 Then
+        If tutorial = 7 And valid = 0 AndAlso skipnoted = 0 Then
             tutorialRichTextBox.Text = "Those squares have different values. Please try again."
 
         End If
 
-        If tutorial = 7 And valid = 1 And oldclicks <= 2 Then
+        If tutorial = 7 And valid = 1 And lastclicks <= 2 Then
             tutorialRichTextBox.Text = "Great!  You are building " + CStr(buildnum) + _
            "'s. See how an hour glass just appeared in those cells? After around 10 seconds, those hour glasses will become empty. Also look at your score, it has gone up by the vale of the cells you have changed.  In this case, you were building " + _
            CStr(buildnum) + "'s And you hit 2 squares of that value so your score went up by " + CStr(buildnum * 2) + _
@@ -209,14 +209,14 @@ Partial Public Class polr
         End If
 
         If tutorial = 10 And valid = 1 Then
-            If addition2 = 1 And temploop = 1 Then
+            If matchfound = 1 And groupcount = 1 Then
                 tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however it was a match sequence, not an addition sequence. " + Chr(13) + "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " + Chr(13) + "Please try again."
             End If
 
-            If addition2 = 1 And temploop > 1 Then
+            If matchfound = 1 And groupcount > 1 Then
                 tutorialRichTextBox.Text = "Good try.  that was a valid sequence, however you are skipping a bit ahead. We will talk about combination sequences shortly but for now, let's just make an addition sequence. " + Chr(13) + "Remember, an addition sequence is when you click more than one square so that the sum of there values is the building number. " + Chr(13) + "Please try again.."
             End If
-            If addition2 = 0 And temploop = 1 Then
+            If matchfound = 0 And groupcount = 1 Then
                 tutorialRichTextBox.Text = "Great!  That was a good addition sequence. " + Chr(13) + "You are building " + CStr(buildnum) + _
                "'s. " + Chr(13) + "Note how an hourglass appears in those cells taht you clicked? As before, after around 10 seconds, those hour glasses will become empty and the squares will be assigned a new random number whose value is in the range 1 to the maximum assignable number which is 7 in this case. " + Chr(13) + "Also, you score has increased by the sum of the values of the squares in the hourglass state. " + Chr(13) + "In this case, that sum is " + CStr(2 * buildnum) + _
                ". " + Chr(13) + "Try again and press next when you are ready."
@@ -232,7 +232,7 @@ Partial Public Class polr
             MessageBox.Show("Sorry, that was not a valid sequence. Please try again")
         End If
 
-        looproot3 = 0
+        i = 0
 
 
         ' On a miss every clicked cell has layer 1 cleared back to 0. A valid sequence has already
@@ -242,12 +242,12 @@ Partial Public Class polr
                 My.Computer.Audio.Play(My.Computer.FileSystem.CurrentDirectory & "\wav\miss.wav")
             End If
 
-            Do While looproot3 < oldclicks
-                boardstart = selected(looproot3)
-                looproot = Int(boardstart / boardWidth)
-                looproot2 = boardstart Mod boardWidth
-                board(looproot, looproot2, 1) = 0
-                looproot3 += 1
+            Do While i < lastclicks
+                source = selected(i)
+                row = Int(source / boardWidth)
+                col = source Mod boardWidth
+                board(row, col, 1) = 0
+                i += 1
             Loop
         End If
 
@@ -473,20 +473,20 @@ Partial Public Class polr
     ''' since Int(Rnd() * maxnum) ranges from 0 to maxnum - 1.
     ''' </summary>
     Public Sub initboard()
-		Dim xroot, yroot As Integer
-		For xroot = 1 To boardHeight - 1
-			For yroot = 0 To boardWidth - 1
-                board(xroot, yroot, 0) = Int(Rnd() * maxnum) + 1
-                board(xroot, yroot, 1) = 0
-                board(xroot, yroot, 2) = 0
-                board(xroot, yroot, 3) = 0
+		Dim row, col As Integer
+		For row = 1 To boardHeight - 1
+			For col = 0 To boardWidth - 1
+                board(row, col, 0) = Int(Rnd() * maxnum) + 1
+                board(row, col, 1) = 0
+                board(row, col, 2) = 0
+                board(row, col, 3) = 0
             Next
         Next
-        For yroot = 0 To boardWidth - 1
-            board(0, yroot, 0) = 0
-            board(0, yroot, 1) = 0
-            board(0, yroot, 2) = 0
-            board(0, yroot, 3) = 0
+        For col = 0 To boardWidth - 1
+            board(0, col, 0) = 0
+            board(0, col, 1) = 0
+            board(0, col, 2) = 0
+            board(0, col, 3) = 0
         Next
     End Sub
 
@@ -622,7 +622,7 @@ Partial Public Class polr
 	Public Function readhighscores() As Boolean
 
 
-        Dim tempstr2 As String
+        Dim scoreline As String
 
         Dim looproot As Integer         'temp variable for reading files
 
@@ -649,13 +649,13 @@ Partial Public Class polr
         Try
             Do While looproot < 60
                 scorenames(looproot) = inreader.ReadLine()
-                tempstr2 = inreader.ReadLine()
+                scoreline = inreader.ReadLine()
                 ' The hashed text is every name and score joined in file order, so editing or
                 ' reordering any line changes the hash.
-                highsave += scorenames(looproot) + tempstr2
+                highsave += scorenames(looproot) + scoreline
 
 
-                scores(looproot) = Convert.ToInt32(tempstr2)
+                scores(looproot) = Convert.ToInt32(scoreline)
 
                 looproot += 1
             Loop
@@ -689,7 +689,7 @@ Partial Public Class polr
 
         finalstring = ByteArrayToString(hashwrite)
 
-        Dim masterloop As Integer
+        Dim hashmatches As Integer
         ' A length mismatch counts as tampering. Otherwise the two strings must match character by
         ' character, case included.
         If finalstring.Length = scorenames(60).Length Then
@@ -700,16 +700,16 @@ Partial Public Class polr
                 looproot += 1
             Loop
             If looproot = finalstring.Length Then
-                masterloop = 1
+                hashmatches = 1
             Else
-                masterloop = 0
+                hashmatches = 0
             End If
 
         Else
-            masterloop = 0
+            hashmatches = 0
         End If
         'if MD5 contents and memory contents are different, then highscores list has been tampered with.
-        If masterloop = 0 Then
+        If hashmatches = 0 Then
             looproot = 0
             Do While looproot < 60
                 scorenames(looproot) = "nobody"
