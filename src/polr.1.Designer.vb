@@ -281,7 +281,7 @@ Partial Class polr
         Me.buttonsmallfont = New System.Windows.Forms.Button
         Me.buttonmediumfont = New System.Windows.Forms.Button
         Me.buttonlargefont = New System.Windows.Forms.Button
-        Me.buttonxrtalargefont = New System.Windows.Forms.Button
+        Me.buttonextralargefont = New System.Windows.Forms.Button
         Me.blankboxm0 = New System.Windows.Forms.PictureBox
         Me.blankboxm1 = New System.Windows.Forms.PictureBox
         Me.blankboxm2 = New System.Windows.Forms.PictureBox
@@ -2196,11 +2196,11 @@ Partial Class polr
         Me.buttonlargefont.Name = "buttonlargefont"
         Me.buttonlargefont.Visible = False
         '
-        'buttonxrtalargefont
+        'buttonextralargefont
         '
-        Me.buttonxrtalargefont.Font = New System.Drawing.Font("Microsoft Sans Serif", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.buttonxrtalargefont.Name = "buttonxrtalargefont"
-        Me.buttonxrtalargefont.Visible = False
+        Me.buttonextralargefont.Font = New System.Drawing.Font("Microsoft Sans Serif", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.buttonextralargefont.Name = "buttonextralargefont"
+        Me.buttonextralargefont.Visible = False
         '
         'blankboxm0
         '
@@ -3669,7 +3669,7 @@ Partial Class polr
         Me.Controls.Add(Me.buttonsmallfont)
         Me.Controls.Add(Me.buttonmediumfont)
         Me.Controls.Add(Me.buttonlargefont)
-        Me.Controls.Add(Me.buttonxrtalargefont)
+        Me.Controls.Add(Me.buttonextralargefont)
         Me.Controls.Add(Me.blankboxm0)
         Me.Controls.Add(Me.blankboxm1)
         Me.Controls.Add(Me.blankboxm2)

@@ -953,7 +953,7 @@ Partial Public Class polr
                         ElseIf tempcell.Text.Length > 2 Then
                             tempcell.Font = buttonlargefont.Font
                         Else
-                            tempcell.Font = buttonxrtalargefont.Font
+                            tempcell.Font = buttonextralargefont.Font
                         End If
                 End Select
             Next

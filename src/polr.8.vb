@@ -985,7 +985,7 @@ Partial Public Class polr
                             ElseIf (m1.Text.Length > 2) Then
                                 m1.Font = buttonlargefont.Font
                             Else
-                                m1.Font = buttonxrtalargefont.Font
+                                m1.Font = buttonextralargefont.Font
                             End If
                     End Select
 

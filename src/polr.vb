@@ -264,7 +264,7 @@ Partial Public Class polr
     Friend WithEvents xlargedropgone1 As System.Windows.Forms.PictureBox
     Friend WithEvents xlargedropgone2 As System.Windows.Forms.PictureBox
     Friend WithEvents xlargedropgone3 As System.Windows.Forms.PictureBox
-    Friend WithEvents buttonxrtalargefont As System.Windows.Forms.Button
+    Friend WithEvents buttonextralargefont As System.Windows.Forms.Button
     Friend WithEvents hourglassxl19 As System.Windows.Forms.PictureBox
     Friend WithEvents hourglassxl18 As System.Windows.Forms.PictureBox
     Friend WithEvents hourglassxl17 As System.Windows.Forms.PictureBox
