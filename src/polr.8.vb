@@ -118,8 +118,8 @@ Partial Public Class polr
                 Next
             End If
 
-            Dim dropval As Integer
-            Dim droppoints As Integer
+            Dim cellvalue As Integer
+            Dim cellstate As Integer
             Dim n As Integer
 
             ' Cells are stored row-major as n = r * boardWidth + c. With boardWidth 8, row 2,
@@ -132,8 +132,8 @@ Partial Public Class polr
                     n = r * boardWidth + c
                     Dim m1 As Button
                     m1 = cell(n)
-                    dropval = board(r, c, 0)
-                    droppoints = board(r, c, 1)
+                    cellvalue = board(r, c, 0)
+                    cellstate = board(r, c, 1)
                     Dim skip As Integer
                     skip = 0
 
@@ -223,7 +223,7 @@ Partial Public Class polr
                         ' For an empty cell, the no-drop branch below then sets it to 1, so later
                         ' frames leave the button's colour alone until the timer resets it to 0.
                         ' Cells holding a drop keep 0 and are repainted every frame.
-                        If droppoints = 0 Then
+                        If cellstate = 0 Then
                             m1.ForeColor = Color.Black
 
                             ' Row 0 is always drawn as a grey blank and never shows a number,
@@ -233,11 +233,11 @@ Partial Public Class polr
                                 m1.Image = (blankbox.Image)
 
                             Else
-                                ' VB Mod keeps the sign of the dividend. A negative dropval
+                                ' VB Mod keeps the sign of the dividend. A negative cellvalue
                                 ' therefore gives a negative remainder, matches no case, and keeps
                                 ' the cell's previous image and colour. Example: 27 Mod 10 = 7
                                 ' picks DarkRed.
-                                Select Case dropval Mod 10
+                                Select Case cellvalue Mod 10
                                     Case 0
                                         If cellsize = 3 Then
                                             m1.Image = (blankboxxl0.Image)
@@ -367,28 +367,28 @@ Partial Public Class polr
                         ' board(r, c, 1) act as the cell's state: 0 repaints, 1 is left as is, 2
                         ' is a white blank, and 3 and above count the hourglass.
                         If board(r, c, 2) = 0 Then
-                            If droppoints = 0 And board(r, c, 3) = 0 Then
+                            If cellstate = 0 And board(r, c, 3) = 0 Then
                                 board(r, c, 1) = 1
                                 If r <> 0 Then
                                     ' The number is written only on the frame that moves the cell
                                     ' from 0 to 1. A value changed while the cell sits at 1 is not
                                     ' shown until something puts it back to 0.
-                                    m1.Text = (dropval)
+                                    m1.Text = (cellvalue)
                                 End If
-                            ElseIf droppoints = 2 Then
+                            ElseIf cellstate = 2 Then
                                 m1.Image = (blankbox.Image)
                                 m1.BackColor = Color.White
 
-                            ElseIf droppoints > (43 + (5 * I)) Then
+                            ElseIf cellstate > (43 + (5 * I)) Then
                                 cell(n).Image = (blankbox.Image)
                                 board(r, c, 1) = 0
                                 m1.Image = (blankbox.Image)
                                 m1.Text = board(r, c, 0)
-                            ElseIf droppoints >= 3 Then
+                            ElseIf cellstate >= 3 Then
                                 m1.Text = ""
                                 board(r, c, 1) = board(r, c, 1) + 1
 
-                                n1 = droppoints - 3
+                                n1 = cellstate - 3
 
 
                                 Select Case cellsize
