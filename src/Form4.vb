@@ -35,7 +35,7 @@ Public Class Form4
     ''' <summary>
     ''' The number in each button's name is the speed level it stores, 0 to 5.
     ''' </summary>
-    Private Sub RadioButton0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton0.Click
+    Private Sub RadioButton0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton0.Click
         RadioButton0.Checked = True
         RadioButton1.Checked = False
         RadioButton2.Checked = False
@@ -45,7 +45,7 @@ Public Class Form4
         tempspeed = 0
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click
+    Private Sub RadioButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click
         RadioButton0.Checked = False
         RadioButton1.Checked = True
         RadioButton2.Checked = False
@@ -55,7 +55,7 @@ Public Class Form4
         tempspeed = 1
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Click
+    Private Sub RadioButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Click
         RadioButton0.Checked = False
         RadioButton1.Checked = False
         RadioButton2.Checked = True
@@ -65,7 +65,7 @@ Public Class Form4
         tempspeed = 2
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.Click
+    Private Sub RadioButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.Click
         RadioButton0.Checked = False
         RadioButton1.Checked = False
         RadioButton2.Checked = False
@@ -75,7 +75,7 @@ Public Class Form4
         tempspeed = 3
     End Sub
 
-    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.Click
+    Private Sub RadioButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.Click
         RadioButton0.Checked = False
         RadioButton1.Checked = False
         RadioButton2.Checked = False
@@ -85,7 +85,7 @@ Public Class Form4
         tempspeed = 4
     End Sub
 
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.Click
+    Private Sub RadioButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.Click
         RadioButton0.Checked = False
         RadioButton1.Checked = False
         RadioButton2.Checked = False
@@ -119,21 +119,21 @@ Public Class Form4
     End Sub
 
     Sub writecustom()
-        Dim anims As String
+        Dim registration As String
         Dim skill As String
-        Dim music As String
-        Dim soundd As String
-        Dim pic As String
+        Dim sound As String
+        Dim sizeline As String
+        Dim mode As String
         ' When there is no settings file, nothing is written, but the choices are already in polr
         ' for this session.
         If polr.DetermineIfFileExists <> 0 Then
             Dim fs As Stream = New FileStream(My.Computer.FileSystem.CurrentDirectory & "\pol.dat", FileMode.Open, FileAccess.Read)
             Dim sr As New StreamReader(fs)
-            anims = sr.ReadLine
+            registration = sr.ReadLine
             skill = sr.ReadLine
-            soundd = sr.ReadLine
-            music = sr.ReadLine
-            pic = sr.ReadLine
+            sizeline = sr.ReadLine
+            sound = sr.ReadLine
+            mode = sr.ReadLine
             ' The reader must be closed and the five kept lines read before the file is reopened
             ' with FileMode.Create, which empties it.
             sr.Close()
@@ -143,11 +143,11 @@ Public Class Form4
             ' FileMode.Create has just emptied the file, so seeking to the end leaves the writer
             ' at the start, and the seven lines make up the whole file.
             sw.BaseStream.Seek(0, SeekOrigin.End)
-            sw.WriteLine(anims)
+            sw.WriteLine(registration)
             sw.WriteLine(skill)
-            sw.WriteLine(soundd)
-            sw.WriteLine(music)
-            sw.WriteLine(pic)
+            sw.WriteLine(sizeline)
+            sw.WriteLine(sound)
+            sw.WriteLine(mode)
             ' Speed and bound are always the sixth and seventh lines; whatever those lines held
             ' before is replaced.
             sw.WriteLine(tempspeed)
