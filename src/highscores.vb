@@ -5,7 +5,6 @@ Public Class highscores
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Close disposes the form unless it was opened with ShowDialog, which only hides it.
         Me.Close()
     End Sub
 

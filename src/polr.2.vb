@@ -56,7 +56,6 @@ Partial Public Class polr
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Components are released only on an explicit Dispose, not from the finalizer.
         If disposing Then
             If Not (components Is Nothing) Then
                 components.Dispose()

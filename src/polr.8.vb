@@ -23,8 +23,6 @@ Partial Public Class polr
         If oldscore <> score Or scorediff <> 0 Then
             Select Case pbp
                 Case 0
-                    ' Assigning the Integer to Text relies on implicit conversion, which compiles
-                    ' only with Option Strict Off.
                     Pleasewaitlabel.Text = scorediff
                 Case 1
                     Pleasewaitlabel.Text = scorediff

@@ -322,9 +322,6 @@ Partial Public Class polr
     Friend WithEvents missmci As AxMCI.AxMMControl
     Friend WithEvents hourglassmci As AxMCI.AxMMControl
     Friend WithEvents thememci As AxMCI.AxMMControl
-    ''' <summary>
-    ''' Timer3 is a Windows Forms timer and ticks on the UI thread, as Timer1 does.
-    ''' </summary>
     Friend WithEvents Timer3 As System.Windows.Forms.Timer
     Friend WithEvents TurnOnMusicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
@@ -349,16 +346,9 @@ Partial Public Class polr
     Public speedincreased As Integer
     Public randincrease As Integer
 
-    ''' <summary>
-    ''' fulver, soundfx and music are Booleans and start as False until something assigns them.
-    ''' </summary>
     Public fulver As Boolean
     Public soundfx As Boolean
     Public music As Boolean
-    ''' <summary>
-    ''' multiplier is an Integer, so any product it takes part in is checked for overflow like
-    ''' score.
-    ''' </summary>
     Public multiplier As Integer
 
     Public realclicks As Integer
@@ -372,26 +362,14 @@ Partial Public Class polr
 
     'used to saved the user screen dimensions
     Public screenwidth As Integer
-    ''' <summary>
-    ''' screenwidth, screenheight, boardLeft and boardTop are plain Integers. Their values are
-    ''' whatever was last assigned, so they change only when some code writes them again.
-    ''' </summary>
     Public screenheight As Integer
     Public boardLeft As Integer
     Public boardTop As Integer
 
-    ''' <summary>
-    ''' Integer fields start at 0, so counters such as curclicks and numdrops read 0 until first
-    ''' assigned.
-    ''' </summary>
     Public curclicks As Integer
     Public boardSize As Integer
     Public tutorial As Integer
     Public numdrops As Integer
-    ''' <summary>
-    ''' Dim at class level makes these four fields Private, unlike the Public fields around them, so
-    ''' only code inside polr can read or set them. They start as False.
-    ''' </summary>
     Dim smallhold As Boolean
     Dim mediumhold As Boolean
     Dim largehold As Boolean
@@ -403,10 +381,6 @@ Partial Public Class polr
     Public initwidth As Integer
     Public initheight As Integer
     Public history As Integer
-    ''' <summary>
-    ''' gametime is a String and starts as Nothing. gameMilli, gameSeconds, gameMinutes and
-    ''' gameHours are separate Integers, and nothing here keeps the text in step with them.
-    ''' </summary>
     Public gametime As String
     Public gameMilli As Integer
     Public gameSeconds As Integer
@@ -414,30 +388,16 @@ Partial Public Class polr
     Public gameHours As Integer
     Public playboxtop As Integer
     Public playboxleft As Integer
-    ''' <summary>
-    ''' score is a 32-bit Integer. With Visual Basic's default integer overflow checks, a sum past
-    ''' 2,147,483,647 raises OverflowException instead of wrapping, and the same holds for products
-    ''' with multiplier.
-    ''' </summary>
     Public score As Integer
     Public oldscore As Integer
     Public scorediff As Integer
     Public dropspeed As Integer
     Public dropcount As Integer
-    ''' <summary>
-    ''' lastdrop is Object, so what it holds is not type-checked, and it is Nothing until first
-    ''' assigned.
-    ''' </summary>
     Public lastdrop As Object
     Public moveitrefresh As Integer
     Public hourglasscycles As Integer
     Public game As Integer
 
-    ''' <summary>
-    ''' clicks, boardWidth, boardHeight and pause are Object, not Integer. They start as Nothing,
-    ''' and the compiler does not check what is stored in them. Arithmetic or comparisons on them
-    ''' are resolved at run time, so a value of the wrong type fails only when that line runs.
-    ''' </summary>
     Public clicks As Object
     Public boardWidth As Object
     Public boardHeight As Object
@@ -445,11 +405,6 @@ Partial Public Class polr
 
     Public acount As Integer
     'accessory variables
-    ''' <summary>
-    ''' Being a Const, the value 11 is compiled into each place that reads it. Changing it means
-    ''' rebuilding everything that uses it. customCursors below is not sized by this declaration, so
-    ''' its length matches this count only if it is sized from it.
-    ''' </summary>
     Public Const NUM_OF_CURSORS As Integer = 11 'tracks the cursor number
 
 End Class
